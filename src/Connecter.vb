@@ -19,7 +19,7 @@ Public Class Connecter
             client.Credentials = New System.Net.NetworkCredential("appsupport@mail.example", "YOUR_SMTP_PASSWORD")
             client.Port = "587"
             client.EnableSsl = True
-            client.Host = "smtp.gmail.com"
+            client.Host = ConfigurationManager.AppSettings("SmtpHost")
 
 
             msg = New MailMessage
@@ -32,7 +32,7 @@ Public Class Connecter
             client.Send(msg)
             MsgBox("Ajouté avec Succès , Merci de verifier votre boite email nous avons déjè vous envoyé votre  mot de passe et votre nom d'utilisateur ")
             Me.Hide()
-            loog.Show()
+            LoginForm1.Show()
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -49,7 +49,7 @@ Public Class Connecter
             client.Credentials = New System.Net.NetworkCredential("appsupport@mail.example", "YOUR_SMTP_PASSWORD")
             client.Port = "587"
             client.EnableSsl = True
-            client.Host = "smtp.gmail.com"
+            client.Host = ConfigurationManager.AppSettings("SmtpHost")
 
 
 

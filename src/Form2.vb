@@ -146,11 +146,25 @@ Public Class Form2
             QV.Text = Math.Max(Val(QC11.Text), Val(QC22.Text))
         ElseIf Val(QCC.Text) > Val(QC11.Text) + Val(QC22.Text) Then
             QV.Text = Val(QC11.Text) + Val(QC22.Text)
-        ElseIf Math.Max(Val(QC11.Text), Val(QC22.Text)) <= Val(QC.Text) And (Val(QC.Text) <= Val(QC11.Text) + Val(QC22.Text)) Then
+        ElseIf Math.Max(Val(QC11.Text), Val(QC22.Text)) <= Val(QCC.Text) And (Val(QCC.Text) <= Val(QC11.Text) + Val(QC22.Text)) Then
             QV.Text = Val(QCC.Text)
         Else
             QV.Text = Val(QCC.Text)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Note de calcul: the values that the boxes show after Calculer and Vérification.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        MsgBox("Note de calcul" & vbCrLf _
+            & "Montana : a = " & AA.Text & " ; b = " & BB.Text & vbCrLf _
+            & "U = " & U1.Text & " ; V = " & VV1.Text & " ; W = " & W1.Text & " ; K = " & K1.Text & vbCrLf _
+            & "Bassin 1 : A = " & A11.Text & " ha ; C = " & C11.Text & " ; I = " & I11.Text & " m/m ; L = " & L11.Text & " hm ; M = " & M11.Text & " ; m = " & MM11.Text & " ; Q = " & Q11.Text & " m3/s ; Qc = " & QC11.Text & " m3/s" & vbCrLf _
+            & "Bassin 2 : A = " & A22.Text & " ha ; C = " & C22.Text & " ; I = " & I22.Text & " m/m ; L = " & L22.Text & " hm ; M = " & M22.Text & " ; m = " & MM22.Text & " ; Q = " & Q22.Text & " m3/s ; Qc = " & QC22.Text & " m3/s" & vbCrLf _
+            & "Type d'assemblage : " & ComboBox1.Text & vbCrLf _
+            & "Equivalent : A éq = " & AQ.Text & " ha ; C éq = " & CQ.Text & " ; I éq = " & IQ.Text & " m/m ; L éq = " & LQ.Text & " hm ; M éq = " & MQ.Text & " ; m éq = " & MMQ.Text & " ; Q éq = " & QQQ.Text & " m3/s ; Qc éq = " & QCC.Text & " m3/s" & vbCrLf _
+            & "Débit corrigé après vérification : Q = " & QV.Text & " m3/s")
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs)

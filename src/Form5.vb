@@ -8,7 +8,7 @@ Public Class Form5
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        Dim cnx As New SqlConnection("Data source=SQLHOST.example\SQLEXPRESS;Database=SBA;Integrated Security=True")
+        Dim cnx As New SqlConnection(ConfigurationManager.ConnectionStrings("SBA").ConnectionString)
         Dim cmd As New SqlCommand
         cnx.Open()
         cmd.CommandText = "insert into INFO (NOM,PRENOM,EMAIL,TELEPHONE,PROFESSION,PAYS,VILLE,USERNAME,PASSWORD,MESSAGE)VALUES(@NOM,@PRENOM,@EMAIL,@TELEPHONE,@PROFESSION,@PAYS,@VILLE,@USERNAME,@PASSWORD,@MESSAGE)"
@@ -44,7 +44,7 @@ Public Class Form5
 
             Dim msg As New MailMessage()
 
-            Dim SmtpSrv As New SmtpClient("smtp.gmail.com")
+            Dim SmtpSrv As New SmtpClient(ConfigurationManager.AppSettings("SmtpHost"))
             msg.From = New MailAddress("support@mail.example")
             msg.To.Add("support@mail.example")
             msg.Subject = "Demande d'accés à l'Application Hydrau"
@@ -66,7 +66,7 @@ Public Class Form5
 
             Dim msg As New MailMessage()
 
-            Dim SmtpSrv As New SmtpClient("smtp.gmail.com")
+            Dim SmtpSrv As New SmtpClient(ConfigurationManager.AppSettings("SmtpHost"))
             msg.From = New MailAddress("support@mail.example")
             msg.To.Add("support@mail.example")
             msg.Subject = "Demande d'accés à l'Application Hydrau"

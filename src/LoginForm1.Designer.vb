@@ -42,6 +42,8 @@ Partial Class LoginForm1
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
         CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -141,13 +143,33 @@ Partial Class LoginForm1
         Me.Button4.UseVisualStyleBackColor = True
         Me.Button4.Visible = False
         '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(12, 228)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(179, 23)
+        Me.Button5.TabIndex = 10
+        Me.Button5.Text = "Créer un compte"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(203, 228)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(226, 23)
+        Me.Button6.TabIndex = 11
+        Me.Button6.Text = "Mot de passe oublié"
+        Me.Button6.UseVisualStyleBackColor = True
+        '
         'LoginForm1
         '
         Me.AcceptButton = Me.OK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel
-        Me.ClientSize = New System.Drawing.Size(442, 233)
+        Me.ClientSize = New System.Drawing.Size(442, 263)
+        Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button2)
@@ -177,4 +199,6 @@ Partial Class LoginForm1
     Friend WithEvents Button2 As Button
     Friend WithEvents Button3 As Button
     Friend WithEvents Button4 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button6 As Button
 End Class

@@ -10,7 +10,7 @@ Public Class MOTPASSOUBLI
             smtpClient.Credentials = New NetworkCredential("noreply@mail.example", "<smtp-password>")
             smtpClient.Port = "587"
             smtpClient.EnableSsl = True
-            smtpClient.Host = "smtp.gmail.com"
+            smtpClient.Host = ConfigurationManager.AppSettings("SmtpHost")
             mailMessage = New MailMessage()
             mailMessage.From = New MailAddress("noreply@mail.example")
             mailMessage.To.Add(TextBox1.Text)

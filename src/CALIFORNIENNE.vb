@@ -1,0 +1,14 @@
+Public Class CALIFORNIENNE
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim L As Double
+        Dim I As Double
+        Dim T As Double
+        ' Val reads unreadable text as 0.
+        L = Val(TextBox1.Text) 'Longueur du thalweg en Km
+        I = Val(TextBox2.Text) 'Pente moyenne en m/m
+
+        ' 0.0663 h = 3.978 minutes.
+        T = 3.978 * (L ^ 0.77) * (I ^ (-0.385))
+        TextBox3.Text = T
+    End Sub
+End Class
