@@ -17,6 +17,7 @@ Module Ui
 
     Public Sub Run(body As Action)
         Dim failure As Exception = Nothing
+        Dim shown As List(Of String) = Nothing
         Dim worker As New Thread(
             Sub()
                 Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
@@ -30,6 +31,7 @@ Module Ui
                     failure = ex
                 Finally
                     closer.Stop()
+                    shown = Messages
                     For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
                         open.Dispose()
                     Next
@@ -38,7 +40,7 @@ Module Ui
         worker.SetApartmentState(ApartmentState.STA)
         worker.Start()
         worker.Join()
-        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages shown: " & String.Join(" | ", shown) & ")", failure)
     End Sub
 
     Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
