@@ -3,8 +3,14 @@
 # "start" first makes a CA and a certificate for "localhost" and trusts the CA in Mono's user store.
 set -e
 cd "$(dirname "$0")"
+stop() {
+    [ -f smtp.pid ] && kill "$(cat smtp.pid)" 2>/dev/null || true
+    rm -f smtp.pid
+    for i in $(seq 50); do (echo -n > /dev/tcp/127.0.0.1/587) 2>/dev/null || return 0; sleep 0.2; done
+}
 case "$1" in
 start)
+    stop
     if [ ! -f smtp.pfx ]; then
         openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=Hydrau stand-in CA" -keyout ca.key -out ca.pem 2>/dev/null
         openssl req -newkey rsa:2048 -nodes -subj "/CN=localhost" -keyout smtp.key -out smtp.csr 2>/dev/null
@@ -17,11 +23,10 @@ start)
     dotnet build SmtpStub -o SmtpStub/bin/out -v q -nologo >/dev/null
     mono SmtpStub/bin/out/SmtpStub.exe smtp.pfx mail > smtp.log 2>&1 &
     echo $! > smtp.pid
-    for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/587) 2>/dev/null && exit 0; sleep 0.2; done
+    for i in $(seq 50); do (echo -n > /dev/tcp/127.0.0.1/587) 2>/dev/null && exit 0; sleep 0.2; done
     echo "SMTP stand-in did not start" >&2; cat smtp.log >&2; exit 1 ;;
 stop)
-    [ -f smtp.pid ] && kill "$(cat smtp.pid)" 2>/dev/null || true
-    rm -f smtp.pid ;;
+    stop ;;
 *)
     echo "usage: $0 start|stop" >&2; exit 2 ;;
 esac
