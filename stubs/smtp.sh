@@ -12,7 +12,7 @@ case "$1" in
 start)
     stop
     if [ ! -f smtp.pfx ]; then
-        openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=Hydrau stand-in CA" -keyout ca.key -out ca.pem 2>/dev/null
+        openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=Hydrau stand-in CA $(date +%s)" -keyout ca.key -out ca.pem 2>/dev/null
         openssl req -newkey rsa:2048 -nodes -subj "/CN=localhost" -keyout smtp.key -out smtp.csr 2>/dev/null
         printf 'subjectAltName=DNS:localhost\nbasicConstraints=CA:FALSE\nextendedKeyUsage=serverAuth\n' > smtp.ext
         openssl x509 -req -in smtp.csr -CA ca.pem -CAkey ca.key -CAcreateserial -days 3650 -extfile smtp.ext -out smtp.pem 2>/dev/null
