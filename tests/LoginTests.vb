@@ -102,7 +102,6 @@ Public Class LoginTests
                 login.Motdepasse.Text = "<PASSWORD_18>"
                 login.OK.PerformClick()
                 Dim main = Forms.Calcul_HydrauHydro
-                Dim opened As New List(Of Form)
                 For Each button In {main.Button1, main.Button2, main.Button3, main.Button4, main.Button5, main.Button6, main.Button7, main.Button8}
                     button.PerformClick()
                 Next
