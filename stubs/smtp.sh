@@ -11,6 +11,7 @@ stop() {
 case "$1" in
 start)
     stop
+    (echo -n > /dev/tcp/127.0.0.1/587) 2>/dev/null && { echo "127.0.0.1:587 is in use" >&2; exit 1; }
     if [ ! -f smtp.pfx ]; then
         openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=Hydrau stand-in CA $(date +%s)" -keyout ca.key -out ca.pem 2>/dev/null
         openssl req -newkey rsa:2048 -nodes -subj "/CN=localhost" -keyout smtp.key -out smtp.csr 2>/dev/null

@@ -11,6 +11,7 @@ stop() {
 case "$1" in
 start)
     stop
+    (echo -n > /dev/tcp/127.0.0.1/1433) 2>/dev/null && { echo "127.0.0.1:1433 is in use" >&2; exit 1; }
     mkdir -p data
     dotnet build SqlStub -o SqlStub/bin/out -v q -nologo >/dev/null
     dotnet SqlStub/bin/out/SqlStub.dll data/SBA.db ../src/schema.sql > sql.log 2>&1 &
