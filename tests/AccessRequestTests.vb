@@ -6,8 +6,6 @@ Imports System.Diagnostics
 ''' stored rows are read back from its SQLite file with sqlite3.
 ''' </summary>
 Public Class AccessRequestTests
-    Private Shared ReadOnly Stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
-
     Private Shared Function Rows() As String
         Dim start As New ProcessStartInfo("sqlite3", "-separator ""|"" """ & Path.Combine(Stubs, "data", "SBA.db") & """ ""select * from INFO""") With {
             .RedirectStandardOutput = True, .UseShellExecute = False, .StandardOutputEncoding = New Text.UTF8Encoding(False)}

@@ -3,7 +3,7 @@
 ''' (stubs/smtp.sh start); each delivered message is read back from the stand-in's folder.
 ''' </summary>
 Public Class MailTests
-    Private Shared ReadOnly Folder As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "mail"))
+    Private Shared ReadOnly Folder As String = Path.Combine(Stubs, "mail")
 
     Private Shared Function Delivered(action As Action) As List(Of String)
         Directory.CreateDirectory(Folder)

@@ -9,6 +9,7 @@ Imports System.Threading
 ''' </summary>
 Module Ui
     Public Messages As New List(Of String)
+    Public ReadOnly Stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
     Public ReadOnly Property Forms As Global.Hydrau.My.MyProject.MyForms
         Get
             Return Global.Hydrau.My.MyProject.Forms
@@ -53,11 +54,7 @@ Module Ui
         Next
     End Sub
 
-    Public Function Number(box As TextBox) As Double
-        Return Double.Parse(box.Text, CultureInfo.InvariantCulture)
-    End Function
-
     Public Sub Near(expected As Double, box As TextBox)
-        Assert.InRange(Number(box), expected - Math.Abs(expected) * 0.000001, expected + Math.Abs(expected) * 0.000001)
+        Assert.InRange(Double.Parse(box.Text, CultureInfo.InvariantCulture), expected - Math.Abs(expected) * 0.000001, expected + Math.Abs(expected) * 0.000001)
     End Sub
 End Module
