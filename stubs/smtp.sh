@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Starts or stops the SMTP stand-in (stubs/SmtpStub) on 127.0.0.1:587; mail lands in stubs/mail/.
-# "start" first makes a CA and a certificate for "localhost" and trusts the CA in Mono's user store.
+# "start" makes a CA and a certificate for "localhost" once, and trusts the CA in Mono's user store.
 set -e
 cd "$(dirname "$0")"
 stop() {
@@ -19,8 +19,9 @@ start)
         openssl x509 -req -in smtp.csr -CA ca.pem -CAkey ca.key -CAcreateserial -days 3650 -extfile smtp.ext -out smtp.pem 2>/dev/null
         openssl pkcs12 -export -in smtp.pem -inkey smtp.key -out smtp.pfx -passout pass: -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1
         rm -f smtp.csr smtp.ext ca.srl
-        cert-sync --user ca.pem >/dev/null
     fi
+    # On every start: cert-sync makes the user store hold just this list, so another checkout's CA may have replaced ours.
+    cert-sync --user ca.pem >/dev/null
     dotnet build SmtpStub -o SmtpStub/bin/out -v q -nologo >/dev/null
     mono SmtpStub/bin/out/SmtpStub.exe smtp.pfx mail > smtp.log 2>&1 &
     echo $! > smtp.pid
