@@ -15,8 +15,8 @@ Public Class AEP
         Me.TextBox1.Text = A * B * QMOYJ * Val(Me.KJ.Text)
 
         Me.QPTE.Text = Val(Me.PJ.Text) * Val(Me.PH.Text) * DOTh * N / 86400
-        ' Empty R gives Val 0, so this shows Infinity or NaN.
-        Me.QN.Text = Val(Me.PJ.Text) * Val(Me.PH.Text) * DOTh * N / (86400 * Val(Me.R.Text))
+        ' R is typed in %, so 80 stands for 0.8. Empty R gives Val 0, so this shows Infinity or NaN.
+        Me.QN.Text = Val(Me.PJ.Text) * Val(Me.PH.Text) * DOTh * N / (86400 * Val(Me.R.Text) / 100)
     End Sub
 
 End Class

@@ -8,7 +8,12 @@ Public Class CALIFORNIENNE
         I = Val(TextBox2.Text) 'Pente moyenne en m/m
 
         ' 0.0663 h = 3.978 minutes.
-        T = 3.978 * (L ^ 0.77) * (I ^ (-0.385))
-        TextBox3.Text = T
+        If I > 0 Then
+            T = 3.978 * (L ^ 0.77) * (I ^ (-0.385))
+            TextBox3.Text = T
+        Else
+            TextBox3.Text = ""
+            MsgBox("La pente doit être supérieure à 0")
+        End If
     End Sub
 End Class

@@ -10,13 +10,12 @@ Public Class Connecter
     ''' visitor, not the support mailbox.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim msg As MailMessage = New MailMessage()
+        Dim client As SmtpClient = New SmtpClient()
         Try
 
-            Dim msg As MailMessage = New MailMessage()
-
-            Dim client As SmtpClient = New SmtpClient()
             client.UseDefaultCredentials = False
-            client.Credentials = New System.Net.NetworkCredential("appsupport@mail.example", "YOUR_SMTP_PASSWORD")
+            client.Credentials = New System.Net.NetworkCredential("appsupport@mail.example", ConfigurationManager.AppSettings("AppSupportPassword"))
             client.Port = "587"
             client.EnableSsl = True
             client.Host = ConfigurationManager.AppSettings("SmtpHost")
@@ -35,18 +34,20 @@ Public Class Connecter
             LoginForm1.Show()
         Catch ex As Exception
             MsgBox(ex.Message)
-
+        Finally
+            client.Dispose()
+            msg.Dispose()
         End Try
 
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim client As SmtpClient = New SmtpClient()
+        Dim msg As MailMessage = New MailMessage()
         Try
 
-            Dim client As SmtpClient = New SmtpClient()
-            Dim msg As MailMessage = New MailMessage()
             client.UseDefaultCredentials = False
-            client.Credentials = New System.Net.NetworkCredential("appsupport@mail.example", "YOUR_SMTP_PASSWORD")
+            client.Credentials = New System.Net.NetworkCredential("appsupport@mail.example", ConfigurationManager.AppSettings("AppSupportPassword"))
             client.Port = "587"
             client.EnableSsl = True
             client.Host = ConfigurationManager.AppSettings("SmtpHost")
@@ -69,7 +70,9 @@ Public Class Connecter
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
-
+        Finally
+            client.Dispose()
+            msg.Dispose()
         End Try
     End Sub
 End Class

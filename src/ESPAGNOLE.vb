@@ -8,7 +8,12 @@ Public Class ESPAGNOLE
         I = Val(TextBox2.Text) 'Pente moyenne en m/m
 
         ' 0.3 h = 18 minutes.
-        T = 18 * ((L / (I ^ 0.25)) ^ 0.76)
-        TextBox3.Text = T
+        If I > 0 Then
+            T = 18 * ((L / (I ^ 0.25)) ^ 0.76)
+            TextBox3.Text = T
+        Else
+            TextBox3.Text = ""
+            MsgBox("La pente doit être supérieure à 0")
+        End If
     End Sub
 End Class

@@ -7,7 +7,12 @@ Public Class KIRPICH
         L = Val(TextBox1.Text) 'Longueur du thalweg en m
         I = Val(TextBox2.Text) 'Pente moyenne en m/m
 
-        T = 0.01947 * (L ^ 0.77) * (I ^ (-0.385))
-        TextBox3.Text = T
+        If I > 0 Then
+            T = 0.01947 * (L ^ 0.77) * (I ^ (-0.385))
+            TextBox3.Text = T
+        Else
+            TextBox3.Text = ""
+            MsgBox("La pente doit être supérieure à 0")
+        End If
     End Sub
 End Class

@@ -3,11 +3,11 @@ Imports System.Net
 Public Class MOTPASSOUBLI
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim mailMessage As New MailMessage
+        Dim smtpClient As New SmtpClient
         Try
-            Dim mailMessage As New MailMessage
-            Dim smtpClient As New SmtpClient
             smtpClient.UseDefaultCredentials = False
-            smtpClient.Credentials = New NetworkCredential("noreply@mail.example", "<smtp-password>")
+            smtpClient.Credentials = New NetworkCredential("noreply@mail.example", ConfigurationManager.AppSettings("NoReplyPassword"))
             smtpClient.Port = "587"
             smtpClient.EnableSsl = True
             smtpClient.Host = ConfigurationManager.AppSettings("SmtpHost")
@@ -22,6 +22,9 @@ Public Class MOTPASSOUBLI
             Reset.Show()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            smtpClient.Dispose()
+            mailMessage.Dispose()
         End Try
     End Sub
 End Class

@@ -11,8 +11,13 @@ Public Class TURAZZA
 
         ' L and S enter only as their product, so swapping them changes nothing. For example,
         ' L*S=8 and P=0.04 give about 64.8.
-        T = 6.48 * ((L * S) ^ (0.333)) * (P ^ (-0.5))
-        TextBox3.Text = T
+        If P > 0 Then
+            T = 6.48 * ((L * S) ^ (0.333)) * (P ^ (-0.5))
+            TextBox3.Text = T
+        Else
+            TextBox3.Text = ""
+            MsgBox("La pente doit être supérieure à 0")
+        End If
     End Sub
 
 

@@ -8,7 +8,12 @@ Public Class VENTURA
         I = Val(TextBox2.Text) 'Pente moyenne en m/m
 
         ' 0.1272 h = 7.632 minutes.
-        T = 7.632 * Math.Sqrt(S / I)
-        TextBox3.Text = T
+        If I > 0 Then
+            T = 7.632 * Math.Sqrt(S / I)
+            TextBox3.Text = T
+        Else
+            TextBox3.Text = ""
+            MsgBox("La pente doit être supérieure à 0")
+        End If
     End Sub
 End Class

@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Diagnostics
+Imports System.Security.Cryptography
 
 ''' <summary>
 ''' Form5 "Envoyer La demande" against the SQL Server stand-in of stubs/ (stubs/sql.sh start); the
@@ -35,7 +36,12 @@ Public Class AccessRequestTests
                 Dim f = Filled()
                 Dim message = f.MESSAGE.Text
                 f.Button1.PerformClick()
-                Assert.Contains("Zeroual|Chérif|cherif@example.org|0770 11 22 33|Ingénieur|Algérie|Sétif|czeroual|mot-clé|" & message, Rows())
+                Dim row = Rows().Split(ChrW(10)).Single(Function(line) line.EndsWith(message))
+                Assert.StartsWith("Zeroual|Chérif|cherif@example.org|0770 11 22 33|Ingénieur|Algérie|Sétif|czeroual|", row)
+                Assert.DoesNotContain("mot-clé", row)
+                Dim stored = row.Split("|"c)(8).Split(":"c)
+                Dim hash As New Rfc2898DeriveBytes("mot-clé", Convert.FromBase64String(stored(0)), 10000, HashAlgorithmName.SHA256)
+                Assert.Equal(stored(1), Convert.ToBase64String(hash.GetBytes(32)))
                 Assert.Equal({"Ajouté avec Succès"}, Messages)
                 Assert.True(f.IsDisposed)
             End Sub)
@@ -49,9 +55,9 @@ Public Class AccessRequestTests
             Run(Sub()
                     SqlConnection.ClearAllPools()
                     Dim f = Filled()
-                    Assert.Throws(Of SqlException)(Sub() f.Button1.PerformClick())
+                    f.Button1.PerformClick()
                     Assert.False(f.IsDisposed)
-                    Assert.Empty(Messages)
+                    Assert.NotEqual("Ajouté avec Succès", Messages.Single())
                 End Sub)
         Finally
             Process.Start("bash", """" & Path.Combine(Stubs, "sql.sh") & """ start").WaitForExit()

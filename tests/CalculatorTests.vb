@@ -17,7 +17,7 @@ Public Class CalculatorTests
         Run(Sub()
                 Dim f = DirectCast(Open(0), Global.Hydrau.AEP)
                 f.DOT.Text = "150" : f.N.Text = "10000" : f.A.Text = "1.5" : f.B.Text = "1.2"
-                f.KJ.Text = "1.3" : f.PJ.Text = "1.5" : f.PH.Text = "2" : f.R.Text = "0.8"
+                f.KJ.Text = "1.3" : f.PJ.Text = "1.5" : f.PH.Text = "2" : f.R.Text = "80"
                 f.Button1.PerformClick()
                 Near(17.361111111, f.QM)
                 Near(1.8, f.KMAX)
@@ -31,6 +31,7 @@ Public Class CalculatorTests
     <Fact>
     Public Sub EuSizesThePipeAndChecksSelfCleaning()
         Run(Sub()
+                DecimalComma()
                 Dim f = DirectCast(Open(1), Global.Hydrau.Form3)
                 f.DOT.Text = "150" : f.N.Text = "10000" : f.R.Text = "0.8" : f.CPJ.Text = "1.3" : f.CPH.Text = "1"
                 f.TDILU.Text = "10" : f.QEUI.Text = "2" : f.I1.Text = "0.01" : f.K.Text = "70" : f.DN.Text = "300" : f.RV.Text = "0.9"
@@ -110,6 +111,7 @@ Public Class CalculatorTests
     <Fact>
     Public Sub BasinsInParallelAreBoundedByTheSumOfTheFlows()
         Run(Sub()
+                DecimalComma()
                 Dim f = Basins()
                 f.ComboBox1.Text = "En paralléle"
                 f.Button1.PerformClick()
@@ -183,6 +185,7 @@ Public Class CalculatorTests
     <Fact>
     Public Sub TcAdoptedLeavesOutTheMethodsNotComputed()
         Run(Sub()
+                DecimalComma()
                 Dim tc = DirectCast(Open(6), Global.Hydrau.TC)
                 tc.Button2.PerformClick()
                 Forms.KIRPICH.TextBox1.Text = "1000" : Forms.KIRPICH.TextBox2.Text = "0.01"
@@ -196,6 +199,24 @@ Public Class CalculatorTests
                 Assert.Equal("0", adopted.ESP.Text)
                 Near(152.64, adopted.VEN)
                 Near((23.408088542 + 152.64) / 2, adopted.TCA)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EachTcMethodRefusesAZeroSlope()
+        Run(Sub()
+                Dim tc = DirectCast(Open(6), Global.Hydrau.TC)
+                For Each button In {tc.Button2, tc.Button3, tc.Button4, tc.Button5, tc.Button6}
+                    button.PerformClick()
+                Next
+                Forms.TURAZZA.TextBox2.Text = "4"
+                For Each method In New Form() {Forms.KIRPICH, Forms.ESPAGNOLE, Forms.TURAZZA, Forms.VENTURA, Forms.CALIFORNIENNE}
+                    method.Controls("TextBox1").Text = "2"
+                    method.Controls("TextBox3").Text = "50"
+                    DirectCast(method.Controls("Button1"), Button).PerformClick()
+                    Assert.Equal("", method.Controls("TextBox3").Text)
+                Next
+                Assert.Equal(5, Messages.Count)
             End Sub)
     End Sub
 End Class

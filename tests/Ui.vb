@@ -54,7 +54,14 @@ Module Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' The number format of a French system, with its decimal comma, for the rest of the test.
+    ''' </summary>
+    Public Sub DecimalComma()
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR")
+    End Sub
+
     Public Sub Near(expected As Double, box As TextBox)
-        Assert.InRange(Double.Parse(box.Text, CultureInfo.InvariantCulture), expected - Math.Abs(expected) * 0.000001, expected + Math.Abs(expected) * 0.000001)
+        Assert.InRange(Double.Parse(box.Text), expected - Math.Abs(expected) * 0.000001, expected + Math.Abs(expected) * 0.000001)
     End Sub
 End Module
