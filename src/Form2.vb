@@ -107,12 +107,11 @@ Public Class Form2
             aeq = Val(A11.Text) + Val(A22.Text)
             ceq = (Val(C11.Text) * Val(A11.Text) + Val(C22.Text) * Val(A22.Text)) / aeq
             ' The weights are the corrected flows read back from QC11 and QC22, so those boxes
-            ' must be written before this line. They show the system's number format, so a decimal
-            ' comma is read as '.'. If both flows are 0, the slope is NaN.
-            ieq = (Val(I11.Text) * Val(QC11.Text.Replace(",", ".")) + Val(I22.Text) * Val(QC22.Text.Replace(",", "."))) / (Val(QC11.Text.Replace(",", ".")) + Val(QC22.Text.Replace(",", ".")))
+            ' must be written before this line. If both flows are 0, the slope is NaN.
+            ieq = (Val(I11.Text) * NombreAffiché(QC11) + Val(I22.Text) * NombreAffiché(QC22)) / (NombreAffiché(QC11) + NombreAffiché(QC22))
             ' The length comes from the basin with the larger corrected flow. On a tie, basin 2 is
             ' used.
-            If Val(QC11.Text.Replace(",", ".")) > Val(QC22.Text.Replace(",", ".")) Then
+            If NombreAffiché(QC11) > NombreAffiché(QC22) Then
                 qcq = Val(L11.Text)
             Else
                 qcq = Val(L22.Text)
@@ -138,19 +137,18 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Bounds the equivalent flow between the larger single-basin flow and the sum of both flows,
-    ''' as Calculer shows them in the system's number format (a decimal comma is read as '.').
+    ''' Bounds the equivalent flow between the larger single-basin flow and the sum of both flows.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Verification
-        If Val(QCC.Text.Replace(",", ".")) < Math.Max(Val(QC11.Text.Replace(",", ".")), Val(QC22.Text.Replace(",", "."))) Then
-            QV.Text = Math.Max(Val(QC11.Text.Replace(",", ".")), Val(QC22.Text.Replace(",", ".")))
-        ElseIf Val(QCC.Text.Replace(",", ".")) > Val(QC11.Text.Replace(",", ".")) + Val(QC22.Text.Replace(",", ".")) Then
-            QV.Text = Val(QC11.Text.Replace(",", ".")) + Val(QC22.Text.Replace(",", "."))
-        ElseIf Math.Max(Val(QC11.Text.Replace(",", ".")), Val(QC22.Text.Replace(",", "."))) <= Val(QCC.Text.Replace(",", ".")) And (Val(QCC.Text.Replace(",", ".")) <= Val(QC11.Text.Replace(",", ".")) + Val(QC22.Text.Replace(",", "."))) Then
-            QV.Text = Val(QCC.Text.Replace(",", "."))
+        If NombreAffiché(QCC) < Math.Max(NombreAffiché(QC11), NombreAffiché(QC22)) Then
+            QV.Text = Math.Max(NombreAffiché(QC11), NombreAffiché(QC22))
+        ElseIf NombreAffiché(QCC) > NombreAffiché(QC11) + NombreAffiché(QC22) Then
+            QV.Text = NombreAffiché(QC11) + NombreAffiché(QC22)
+        ElseIf Math.Max(NombreAffiché(QC11), NombreAffiché(QC22)) <= NombreAffiché(QCC) And (NombreAffiché(QCC) <= NombreAffiché(QC11) + NombreAffiché(QC22)) Then
+            QV.Text = NombreAffiché(QCC)
         Else
-            QV.Text = Val(QCC.Text.Replace(",", "."))
+            QV.Text = NombreAffiché(QCC)
         End If
     End Sub
 

@@ -18,17 +18,16 @@ Public Class Form3
         QMS.Text = qp
         'Calcul du débit de pointe horaire
         ki = 1.5 + 2.5 / Math.Sqrt(QMS.Text)
-        ' Provisional value; each branch below recomputes it after CPH is replaced. The boxes that
-        ' this code fills show the system's number format, so a decimal comma is read as '.'.
-        qpjk = Val(QMD.Text.Replace(",", ".")) * Val(CPH.Text.Replace(",", ".")) * Val(CPJ.Text)
+        ' Provisional value; each branch below recomputes it after CPH is replaced.
+        qpjk = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
         QPD.Text = qpjk
         ' The peak factor is kept within 1.5 to 4; it exceeds 4 whenever Qms is below 1 l/s. For
         ' example, Qms = 25 l/s gives 1.5 + 2.5/5 = 2.0.
         If ki > 4 Then
             CPH.Text = 4
-            qpjk = Val(QMD.Text.Replace(",", ".")) * Val(CPH.Text.Replace(",", ".")) * Val(CPJ.Text)
+            qpjk = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
             QPD.Text = qpjk
-            ren = Val(QMD.Text.Replace(",", ".")) * Val(TDILU.Text) / 100
+            ren = NombreAffiché(QMD) * Val(TDILU.Text) / 100
             QECP.Text = ren
             QTS.Text = ren + qpjk + Val(QEUI.Text)
             ' Converts l/s to m3/s.
@@ -36,7 +35,7 @@ Public Class Form3
             'Dimensionnement du réseaux
             V31 = Val(I1.Text)
             kb = Val(K.Text)
-            QCA = Val(QC.Text.Replace(",", "."))
+            QCA = NombreAffiché(QC)
             ' Manning full pipe, Q = K·πD²/4·(D/4)^(2/3)·√I, solved for D in metres, then times
             ' 1000 for mm.
             DTHE = 1000 * (4 ^ (5 / 3) * QCA / (kb * Math.PI * V31 ^ (1 / 2))) ^ (3 / 8)
@@ -52,16 +51,16 @@ Public Class Form3
             VAU.Text = Vauto
         ElseIf ki < 1.5 Then
             CPH.Text = 1.5
-            qpjk = Val(QMD.Text.Replace(",", ".")) * Val(CPH.Text.Replace(",", ".")) * Val(CPJ.Text)
+            qpjk = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
             QPD.Text = qpjk
-            ren = Val(QMD.Text.Replace(",", ".")) * Val(TDILU.Text) / 100
+            ren = NombreAffiché(QMD) * Val(TDILU.Text) / 100
             QECP.Text = ren
             QTS.Text = ren + qpjk + Val(QEUI.Text)
             QC.Text = (ren + qpjk + Val(QEUI.Text)) * 0.001
             'Dimensionnement du réseaux
             V31 = Val(I1.Text)
             kb = Val(K.Text)
-            QCA = Val(QC.Text.Replace(",", "."))
+            QCA = NombreAffiché(QC)
             DTHE = 1000 * (4 ^ (5 / 3) * QCA / (kb * Math.PI * V31 ^ (1 / 2))) ^ (3 / 8)
             DT.Text = DTHE
             Sp = kb * (Val(DN.Text) * 0.001 / 4) ^ (2 / 3) * V31 ^ (1 / 2)
@@ -73,16 +72,16 @@ Public Class Form3
             VAU.Text = Vauto
         ElseIf (1.5 <= ki) And (ki <= 4) Then
             CPH.Text = ki
-            qpjk = Val(QMD.Text.Replace(",", ".")) * Val(CPH.Text.Replace(",", ".")) * Val(CPJ.Text)
+            qpjk = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
             QPD.Text = qpjk
-            ren = Val(QMD.Text.Replace(",", ".")) * Val(TDILU.Text) / 100
+            ren = NombreAffiché(QMD) * Val(TDILU.Text) / 100
             QECP.Text = ren
             QTS.Text = ren + qpjk + Val(QEUI.Text)
             QC.Text = (ren + qpjk + Val(QEUI.Text)) * 0.001
             'Dimensionnement du réseaux'
             V31 = Val(I1.Text)
             kb = Val(K.Text)
-            QCA = Val(QC.Text.Replace(",", "."))
+            QCA = NombreAffiché(QC)
             DTHE = 1000 * (4 ^ (5 / 3) * QCA / (kb * Math.PI * V31 ^ (1 / 2))) ^ (3 / 8)
             DT.Text = DTHE
             Sp = kb * (Val(DN.Text) * 0.001 / 4) ^ (2 / 3) * V31 ^ (1 / 2)
@@ -98,11 +97,10 @@ Public Class Form3
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim VA As Double
 
-        VA = Val(VPS.Text.Replace(",", ".")) * Val(RV.Text)
+        VA = NombreAffiché(VPS) * Val(RV.Text)
         VAU.Text = VA
 
-        ' Reads VPS as last shown by Calculer, with a decimal comma read as '.'; both bounds are
-        ' inclusive, in m/s.
+        ' Reads VPS as last shown by Calculer; both bounds are inclusive, in m/s.
         If (0.3 <= VA) And (VA <= 4) Then
             VV.Text = "Verifié"
         Else
