@@ -5,92 +5,92 @@ Public Class Form3
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         'Calcul du débit moyen journalier'
-        Dim Db, QE, ren, ki, V31, QCA, DTHE, kb, Sp, Vpsp, Vauto, qp, qpjk As Double
+        Dim debit_Cdep, debit_Qmd, debit_Qecp, coef_Cph, pente_I1, debit_Qc, diam_DT, coef_K, vitesse_Vps, debit_Qps, vitesse_Vau, debit_Qms, debit_Qpd As Double
 
         ' 86400 seconds per day turns l/day into l/s, e.g. 150 × 10000 / 86400 ≈ 17.4 l/s.
-        Db = Val(DOT.Text) * Val(N.Text) / 86400
-        CDEP.Text = Db
+        debit_Cdep = Val(DOT.Text) * Val(N.Text) / 86400
+        CDEP.Text = debit_Cdep
         'Calcul du débit moyen jour'
-        QE = Db * Val(R.Text)
-        QMD.Text = QE
+        debit_Qmd = debit_Cdep * Val(R.Text)
+        QMD.Text = debit_Qmd
         'Calcul du débit moyen de temps sec'
-        qp = QE * Val(CPJ.Text)
-        QMS.Text = qp
+        debit_Qms = debit_Qmd * Val(CPJ.Text)
+        QMS.Text = debit_Qms
         'Calcul du débit de pointe horaire
-        ki = 1.5 + 2.5 / Math.Sqrt(QMS.Text)
+        coef_Cph = 1.5 + 2.5 / Math.Sqrt(QMS.Text)
         ' Provisional value; each branch below recomputes it after CPH is replaced.
-        qpjk = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
-        QPD.Text = qpjk
+        debit_Qpd = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
+        QPD.Text = debit_Qpd
         ' The peak factor is kept within 1.5 to 4; it exceeds 4 whenever Qms is below 1 l/s. For
         ' example, Qms = 25 l/s gives 1.5 + 2.5/5 = 2.0.
-        If ki > 4 Then
+        If coef_Cph > 4 Then
             CPH.Text = 4
-            qpjk = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
-            QPD.Text = qpjk
-            ren = NombreAffiché(QMD) * Val(TDILU.Text) / 100
-            QECP.Text = ren
-            QTS.Text = ren + qpjk + Val(QEUI.Text)
+            debit_Qpd = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
+            QPD.Text = debit_Qpd
+            debit_Qecp = NombreAffiché(QMD) * Val(TDILU.Text) / 100
+            QECP.Text = debit_Qecp
+            QTS.Text = debit_Qecp + debit_Qpd + Val(QEUI.Text)
             ' Converts l/s to m3/s.
-            QC.Text = (ren + qpjk + Val(QEUI.Text)) * 0.001
+            QC.Text = (debit_Qecp + debit_Qpd + Val(QEUI.Text)) * 0.001
             'Dimensionnement du réseaux
-            V31 = Val(I1.Text)
-            kb = Val(K.Text)
-            QCA = NombreAffiché(QC)
+            pente_I1 = Val(I1.Text)
+            coef_K = Val(K.Text)
+            debit_Qc = NombreAffiché(QC)
             ' Manning full pipe, Q = K·πD²/4·(D/4)^(2/3)·√I, solved for D in metres, then times
             ' 1000 for mm.
-            DTHE = 1000 * (4 ^ (5 / 3) * QCA / (kb * Math.PI * V31 ^ (1 / 2))) ^ (3 / 8)
-            DT.Text = DTHE
+            diam_DT = 1000 * (4 ^ (5 / 3) * debit_Qc / (coef_K * Math.PI * pente_I1 ^ (1 / 2))) ^ (3 / 8)
+            DT.Text = diam_DT
             ' Uses the nominal DN typed by the user, not the computed DT, with hydraulic radius
             ' D/4.
-            Sp = kb * (Val(DN.Text) * 0.001 / 4) ^ (2 / 3) * V31 ^ (1 / 2)
-            Vpsp = Sp * Math.PI * (Val(DN.Text) * 0.001 / 2) ^ 2
-            QPS.Text = Vpsp
-            VPS.Text = Sp
-            RQ.Text = QCA / Vpsp
-            Vauto = Sp * Val(RV.Text)
-            VAU.Text = Vauto
-        ElseIf ki < 1.5 Then
+            vitesse_Vps = coef_K * (Val(DN.Text) * 0.001 / 4) ^ (2 / 3) * pente_I1 ^ (1 / 2)
+            debit_Qps = vitesse_Vps * Math.PI * (Val(DN.Text) * 0.001 / 2) ^ 2
+            QPS.Text = debit_Qps
+            VPS.Text = vitesse_Vps
+            RQ.Text = debit_Qc / debit_Qps
+            vitesse_Vau = vitesse_Vps * Val(RV.Text)
+            VAU.Text = vitesse_Vau
+        ElseIf coef_Cph < 1.5 Then
             CPH.Text = 1.5
-            qpjk = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
-            QPD.Text = qpjk
-            ren = NombreAffiché(QMD) * Val(TDILU.Text) / 100
-            QECP.Text = ren
-            QTS.Text = ren + qpjk + Val(QEUI.Text)
-            QC.Text = (ren + qpjk + Val(QEUI.Text)) * 0.001
+            debit_Qpd = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
+            QPD.Text = debit_Qpd
+            debit_Qecp = NombreAffiché(QMD) * Val(TDILU.Text) / 100
+            QECP.Text = debit_Qecp
+            QTS.Text = debit_Qecp + debit_Qpd + Val(QEUI.Text)
+            QC.Text = (debit_Qecp + debit_Qpd + Val(QEUI.Text)) * 0.001
             'Dimensionnement du réseaux
-            V31 = Val(I1.Text)
-            kb = Val(K.Text)
-            QCA = NombreAffiché(QC)
-            DTHE = 1000 * (4 ^ (5 / 3) * QCA / (kb * Math.PI * V31 ^ (1 / 2))) ^ (3 / 8)
-            DT.Text = DTHE
-            Sp = kb * (Val(DN.Text) * 0.001 / 4) ^ (2 / 3) * V31 ^ (1 / 2)
-            Vpsp = Sp * Math.PI * (Val(DN.Text) * 0.001 / 2) ^ 2
-            QPS.Text = Vpsp
-            VPS.Text = Sp
-            RQ.Text = QCA / Vpsp
-            Vauto = Sp * Val(RV.Text)
-            VAU.Text = Vauto
-        ElseIf (1.5 <= ki) And (ki <= 4) Then
-            CPH.Text = ki
-            qpjk = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
-            QPD.Text = qpjk
-            ren = NombreAffiché(QMD) * Val(TDILU.Text) / 100
-            QECP.Text = ren
-            QTS.Text = ren + qpjk + Val(QEUI.Text)
-            QC.Text = (ren + qpjk + Val(QEUI.Text)) * 0.001
+            pente_I1 = Val(I1.Text)
+            coef_K = Val(K.Text)
+            debit_Qc = NombreAffiché(QC)
+            diam_DT = 1000 * (4 ^ (5 / 3) * debit_Qc / (coef_K * Math.PI * pente_I1 ^ (1 / 2))) ^ (3 / 8)
+            DT.Text = diam_DT
+            vitesse_Vps = coef_K * (Val(DN.Text) * 0.001 / 4) ^ (2 / 3) * pente_I1 ^ (1 / 2)
+            debit_Qps = vitesse_Vps * Math.PI * (Val(DN.Text) * 0.001 / 2) ^ 2
+            QPS.Text = debit_Qps
+            VPS.Text = vitesse_Vps
+            RQ.Text = debit_Qc / debit_Qps
+            vitesse_Vau = vitesse_Vps * Val(RV.Text)
+            VAU.Text = vitesse_Vau
+        ElseIf (1.5 <= coef_Cph) And (coef_Cph <= 4) Then
+            CPH.Text = coef_Cph
+            debit_Qpd = NombreAffiché(QMD) * NombreAffiché(CPH) * Val(CPJ.Text)
+            QPD.Text = debit_Qpd
+            debit_Qecp = NombreAffiché(QMD) * Val(TDILU.Text) / 100
+            QECP.Text = debit_Qecp
+            QTS.Text = debit_Qecp + debit_Qpd + Val(QEUI.Text)
+            QC.Text = (debit_Qecp + debit_Qpd + Val(QEUI.Text)) * 0.001
             'Dimensionnement du réseaux'
-            V31 = Val(I1.Text)
-            kb = Val(K.Text)
-            QCA = NombreAffiché(QC)
-            DTHE = 1000 * (4 ^ (5 / 3) * QCA / (kb * Math.PI * V31 ^ (1 / 2))) ^ (3 / 8)
-            DT.Text = DTHE
-            Sp = kb * (Val(DN.Text) * 0.001 / 4) ^ (2 / 3) * V31 ^ (1 / 2)
-            Vpsp = Sp * Math.PI * (Val(DN.Text) * 0.001 / 2) ^ 2
-            QPS.Text = Vpsp
-            VPS.Text = Sp
-            RQ.Text = QCA / Vpsp
-            Vauto = Sp * Val(RV.Text)
-            VAU.Text = Vauto
+            pente_I1 = Val(I1.Text)
+            coef_K = Val(K.Text)
+            debit_Qc = NombreAffiché(QC)
+            diam_DT = 1000 * (4 ^ (5 / 3) * debit_Qc / (coef_K * Math.PI * pente_I1 ^ (1 / 2))) ^ (3 / 8)
+            DT.Text = diam_DT
+            vitesse_Vps = coef_K * (Val(DN.Text) * 0.001 / 4) ^ (2 / 3) * pente_I1 ^ (1 / 2)
+            debit_Qps = vitesse_Vps * Math.PI * (Val(DN.Text) * 0.001 / 2) ^ 2
+            QPS.Text = debit_Qps
+            VPS.Text = vitesse_Vps
+            RQ.Text = debit_Qc / debit_Qps
+            vitesse_Vau = vitesse_Vps * Val(RV.Text)
+            VAU.Text = vitesse_Vau
         End If
     End Sub
 
