@@ -1,6 +1,6 @@
 Public Class Form2
 
-    Private Sub TextBox20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AA.TextChanged, K1.TextChanged, VV1.TextChanged
+    Private Sub AA_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AA.TextChanged, K1.TextChanged, VV1.TextChanged
 
     End Sub
 
@@ -75,7 +75,7 @@ Public Class Form2
         Q22.Text = q2
         QC22.Text = q2c
         '   Calcul du debit equevalant Qeq pour les bassins en série ou bien  en paralléle
-        Dim meq, mmqop, qqqop, qq, qcq, ceq, aeq, ieq As Double
+        Dim meq, mmeq, qeq, qceq, leq, ceq, aeq, ieq As Double
 
         ' The text must match a list item exactly. Otherwise no equivalent is computed and the
         ' result boxes keep their old values.
@@ -86,21 +86,20 @@ Public Class Form2
             ' 10))^2 ≈ 0.0178.
             ieq = ((l1 + l2) / (l1 / Math.Sqrt(i1) + l2 / Math.Sqrt(i2))) ^ 2
             meq = (l1 + l2) / (Math.Sqrt(aeq))
-            ' qcq holds the total length here and is shown as L éq.
-            qcq = l1 + l2
-            mmqop = (meq / 2) ^ (0.84 * bmontana / (1 + 0.287 * bmontana))
-            qqqop = k * ((ieq ^ u) * (ceq ^ v) * (aeq ^ w))
-            qq = qqqop * mmqop
+            leq = l1 + l2
+            mmeq = (meq / 2) ^ (0.84 * bmontana / (1 + 0.287 * bmontana))
+            qeq = k * ((ieq ^ u) * (ceq ^ v) * (aeq ^ w))
+            qceq = qeq * mmeq
 
             AQ.Text = aeq
 
             CQ.Text = ceq
             IQ.Text = ieq
             MQ.Text = meq
-            LQ.Text = qcq
-            MMQ.Text = mmqop
-            QQQ.Text = qqqop
-            QCC.Text = qq
+            LQ.Text = leq
+            MMQ.Text = mmeq
+            QQQ.Text = qeq
+            QCC.Text = qceq
 
         ElseIf ComboBox1.Text = "En paralléle" Then
 
@@ -112,26 +111,26 @@ Public Class Form2
             ' The length comes from the basin with the larger corrected flow. On a tie, basin 2 is
             ' used.
             If NombreAffiché(QC11) > NombreAffiché(QC22) Then
-                qcq = Val(L11.Text)
+                leq = Val(L11.Text)
             Else
-                qcq = Val(L22.Text)
+                leq = Val(L22.Text)
             End If
-            LQ.Text = qcq
+            LQ.Text = leq
 
-            meq = qcq / (Math.Sqrt(aeq))
-            mmqop = (meq / 2) ^ (0.84 * bmontana / (1 + 0.287 * bmontana))
-            qqqop = k * ((ieq ^ u) * (ceq ^ v) * (aeq ^ w))
-            qq = qqqop * mmqop
+            meq = leq / (Math.Sqrt(aeq))
+            mmeq = (meq / 2) ^ (0.84 * bmontana / (1 + 0.287 * bmontana))
+            qeq = k * ((ieq ^ u) * (ceq ^ v) * (aeq ^ w))
+            qceq = qeq * mmeq
 
             AQ.Text = aeq
 
             CQ.Text = ceq
             IQ.Text = ieq
             MQ.Text = meq
-            LQ.Text = qcq
-            MMQ.Text = mmqop
-            QQQ.Text = qqqop
-            QCC.Text = qq
+            LQ.Text = leq
+            MMQ.Text = mmeq
+            QQQ.Text = qeq
+            QCC.Text = qceq
 
         End If
     End Sub
