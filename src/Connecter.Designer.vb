@@ -23,8 +23,8 @@ Partial Class Connecter
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Connecter))
-        Me.PASSWORDD = New System.Windows.Forms.TextBox()
-        Me.USERNAME = New System.Windows.Forms.TextBox()
+        Me.PRENOM = New System.Windows.Forms.TextBox()
+        Me.NOM = New System.Windows.Forms.TextBox()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -37,20 +37,20 @@ Partial Class Connecter
         Me.Label3 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'PASSWORDD
+        'PRENOM
         '
-        Me.PASSWORDD.Location = New System.Drawing.Point(174, 76)
-        Me.PASSWORDD.Name = "PASSWORDD"
-        Me.PASSWORDD.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
-        Me.PASSWORDD.Size = New System.Drawing.Size(305, 20)
-        Me.PASSWORDD.TabIndex = 4
+        Me.PRENOM.Location = New System.Drawing.Point(174, 76)
+        Me.PRENOM.Name = "PRENOM"
+        Me.PRENOM.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.PRENOM.Size = New System.Drawing.Size(305, 20)
+        Me.PRENOM.TabIndex = 4
         '
-        'USERNAME
+        'NOM
         '
-        Me.USERNAME.Location = New System.Drawing.Point(174, 50)
-        Me.USERNAME.Name = "USERNAME"
-        Me.USERNAME.Size = New System.Drawing.Size(305, 20)
-        Me.USERNAME.TabIndex = 5
+        Me.NOM.Location = New System.Drawing.Point(174, 50)
+        Me.NOM.Name = "NOM"
+        Me.NOM.Size = New System.Drawing.Size(305, 20)
+        Me.NOM.TabIndex = 5
         '
         'Label14
         '
@@ -149,9 +149,9 @@ Partial Class Connecter
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.MESSAGE)
         Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.PASSWORDD)
+        Me.Controls.Add(Me.PRENOM)
         Me.Controls.Add(Me.TextBox2)
-        Me.Controls.Add(Me.USERNAME)
+        Me.Controls.Add(Me.NOM)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
@@ -166,8 +166,8 @@ Partial Class Connecter
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents PASSWORDD As TextBox
-    Friend WithEvents USERNAME As TextBox
+    Friend WithEvents PRENOM As TextBox
+    Friend WithEvents NOM As TextBox
     Friend WithEvents Label14 As Label
     Friend WithEvents Label13 As Label
     Friend WithEvents Label1 As Label

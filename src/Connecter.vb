@@ -16,12 +16,10 @@ Public Class Connecter
 
             client.UseDefaultCredentials = False
             client.Credentials = New System.Net.NetworkCredential("appsupport@mail.example", ConfigurationManager.AppSettings("AppSupportPassword"))
-            client.Port = "587"
+            client.Port = 587
             client.EnableSsl = True
             client.Host = ConfigurationManager.AppSettings("SmtpHost")
 
-
-            msg = New MailMessage
             msg.From = New MailAddress("appsupport@mail.example")
             ' An empty or malformed address makes To.Add throw, so the catch shows the error and
             ' the form stays open with nothing sent.
@@ -48,20 +46,15 @@ Public Class Connecter
 
             client.UseDefaultCredentials = False
             client.Credentials = New System.Net.NetworkCredential("appsupport@mail.example", ConfigurationManager.AppSettings("AppSupportPassword"))
-            client.Port = "587"
+            client.Port = 587
             client.EnableSsl = True
             client.Host = ConfigurationManager.AppSettings("SmtpHost")
 
-
-
-
-            msg = New MailMessage
             msg.From = New MailAddress("appsupport@mail.example")
             msg.To.Add("appsupport@mail.example")
             msg.Subject = "Demande d'accés à l'Application Hydrau"
-            ' USERNAME holds the last name and PASSWORDD the first name, matching the Nom and
-            ' Prénom labels; TextBox1 is the phone and TextBox2 the e-mail.
-            msg.Body = "Hello AppSupport " & vbNewLine & TextBox2.Text & vbNewLine & "send you the following message  " & vbNewLine & MESSAGE.Text & vbNewLine & "Nom :" & USERNAME.Text & vbNewLine & "Prénom :" & PASSWORDD.Text & vbNewLine & "Email :" & TextBox2.Text & vbNewLine & "Téléphone :" & TextBox1.Text
+            ' TextBox1 is the phone and TextBox2 the e-mail.
+            msg.Body = "Hello AppSupport " & vbNewLine & TextBox2.Text & vbNewLine & "send you the following message  " & vbNewLine & MESSAGE.Text & vbNewLine & "Nom :" & NOM.Text & vbNewLine & "Prénom :" & PRENOM.Text & vbNewLine & "Email :" & TextBox2.Text & vbNewLine & "Téléphone :" & TextBox1.Text
 
             client.Send(msg)
             MsgBox("Votre message a été envoyé par succès on va vous répondre le plus top possible par notre adresse email appsupport@mail.example  merci de verrifier votre boite email ou spam")

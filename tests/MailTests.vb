@@ -18,7 +18,7 @@ Public Class MailTests
                 Forms.LoginForm1.Show()
                 Forms.LoginForm1.Button5.PerformClick()
                 Dim f = Forms.Connecter
-                f.USERNAME.Text = "Benali" : f.PASSWORDD.Text = "Hélène" : f.TextBox2.Text = "helene@example.org"
+                f.NOM.Text = "Benali" : f.PRENOM.Text = "Hélène" : f.TextBox2.Text = "helene@example.org"
                 f.TextBox1.Text = "0555 12 34 56" : f.MESSAGE.Text = "Accès demandé"
                 Dim mail = Delivered(Sub() f.Button2.PerformClick()).Single()
                 Assert.Contains("To: appsupport@mail.example", mail)
