@@ -1,5 +1,5 @@
 Public Class Form4
-    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles K.TextChanged
+    Private Sub K_TextChanged(sender As Object, e As EventArgs) Handles K.TextChanged
 
     End Sub
 
@@ -8,9 +8,9 @@ Public Class Form4
         pente_I1 = Val(I1.Text)
         coef_K = Val(K.Text)
         debit_Qc = Val(QC.Text)
-        ' Inverts the full-section formula below, Q = K·π·√I·D^2.75/4^1.75; 0.3636… is 1/2.75, and
+        ' Inverts the full-section formula below, Q = K·π·√I·D^2.75/4^1.75, and
         ' 1000 turns metres into mm.
-        Dim diam_DT As Double = 1000 * (4 ^ 1.75 * (debit_Qc) / (coef_K * Math.PI * pente_I1 ^ 0.5)) ^ 0.36363636363636365
+        Dim diam_DT As Double = 1000 * (4 ^ 1.75 * (debit_Qc) / (coef_K * Math.PI * pente_I1 ^ 0.5)) ^ (1 / 2.75)
         DT.Text = diam_DT
         Dim vitesse_Vps, debit_Qps As Double
         vitesse_Vps = coef_K * (Val(DN.Text) * 0.001 / 4) ^ 0.75 * pente_I1 ^ 0.5

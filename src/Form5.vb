@@ -39,7 +39,7 @@ Public Class Form5
 
     End Sub
 
-    Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -57,7 +57,7 @@ Public Class Form5
             msg.To.Add("support@mail.example")
             msg.Subject = "Demande d'accés à l'Application Hydrau"
             msg.Body = EMAIL.Text & vbCrLf & "Send you the following message " & vbCrLf & MESSAGE.Text
-            SmtpSrv.Port = "587"
+            SmtpSrv.Port = 587
             SmtpSrv.Credentials = New System.Net.NetworkCredential("support@mail.example",
                ConfigurationManager.AppSettings("SupportPassword"))
             SmtpSrv.EnableSsl = True
@@ -92,7 +92,7 @@ Public Class Form5
                 & "Nom d'utilisateur" & USERNAME.Text & vbCrLf _
                 & "Mot de passe : **********" & vbCrLf _
                 & "Message :" & MESSAGE.Text
-            SmtpSrv.Port = "587"
+            SmtpSrv.Port = 587
             SmtpSrv.Credentials = New System.Net.NetworkCredential("support@mail.example",
                ConfigurationManager.AppSettings("SupportPassword"))
             SmtpSrv.EnableSsl = True

@@ -8,10 +8,9 @@ Public Class MOTPASSOUBLI
         Try
             smtpClient.UseDefaultCredentials = False
             smtpClient.Credentials = New NetworkCredential("noreply@mail.example", ConfigurationManager.AppSettings("NoReplyPassword"))
-            smtpClient.Port = "587"
+            smtpClient.Port = 587
             smtpClient.EnableSsl = True
             smtpClient.Host = ConfigurationManager.AppSettings("SmtpHost")
-            mailMessage = New MailMessage()
             mailMessage.From = New MailAddress("noreply@mail.example")
             mailMessage.To.Add(TextBox1.Text)
             mailMessage.Subject = "Demande de mot de passe"
